@@ -1,0 +1,56 @@
+Partial Class Form_BrasaRio
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox_Illumination As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox_FOV_CCD As System.Windows.Forms.GroupBox
+    Friend WithEvents Label_Block_Deluxe_Feature_2 As System.Windows.Forms.Label
+    Friend WithEvents Label_Photo_Dimensions As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Photo_Dimensions As System.Windows.Forms.TextBox
+    Friend WithEvents Label_SelectedCameraFWC As System.Windows.Forms.Label
+    Friend WithEvents TextBox_SelectedCameraFWC As System.Windows.Forms.TextBox
+    Friend WithEvents Label_SelectedcameraSystemGain As System.Windows.Forms.Label
+    Friend WithEvents TextBox_SelectedCameraSystemGain As System.Windows.Forms.TextBox
+    Friend WithEvents TabControl_CCD As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage_Product As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_Chip As System.Windows.Forms.TabPage
+    Friend WithEvents Label_Block_Deluxe_Feature_3 As System.Windows.Forms.Label
+    Friend WithEvents Label_Block_Std_Feature_2 As System.Windows.Forms.Label
+    Friend WithEvents Label_Block_Std_Feature_3 As System.Windows.Forms.Label
+    Friend WithEvents Label_Block_Deluxe_Feature_4 As System.Windows.Forms.Label
+    Friend WithEvents Label_Block_Deluxe_Feature_5 As System.Windows.Forms.Label
+    Friend WithEvents Label_WorkingDir As System.Windows.Forms.Label
+    Friend WithEvents Label_ADUValueForFlat As System.Windows.Forms.Label
+    Friend WithEvents TextBox_ADUValueForFlat As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Stars As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Stars As System.Windows.Forms.TextBox
+    Private WithEvents CheckBox_BarlowUsed As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox_SelectedCameraDynamics As System.Windows.Forms.TextBox
+    Friend WithEvents Label_SelectedCameraDynamics As System.Windows.Forms.Label
+    Friend WithEvents TabPage_Characteristics As System.Windows.Forms.TabPage
+    Friend WithEvents UpgradeToDeluxeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TextBox_SelectedCameraSupMagOnSameFOV As System.Windows.Forms.TextBox
+    Friend WithEvents Label_SelectedCameraSupMagOnSameFOV As System.Windows.Forms.Label
+    Friend WithEvents TextBox_SelectedCameraADConverterNeeded As System.Windows.Forms.TextBox
+    Friend WithEvents Label_SelectedCameraADConverterNeeded As System.Windows.Forms.Label
+    Friend WithEvents ContextMenuStrip_WorkDir As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem_WorkDir_InstallationDir As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MyDocuments_WorkDir_Directory As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_WorkDir_Cancel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip_TelescopeManufacturer As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem_TelescopeManufacturer_Visit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_TelescopeManufacturer_Cancel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator_WorkDir As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator_TelescopeManufacturer_Separator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ContextMenuStrip_EyepieceManufacturer As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem_EyepieceManufacturer_Visit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator_EyepieceManufacturer_Separator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem_EyepieceManufacturer_Cancel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip_CameraManufacturer As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem_CameraManufacturer_Visit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator_CameraManufacturer As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem_CameraManufacturer_Cancel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip_BarlowManufacturer As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem_BarlowManufacturer_Visit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator__BarlowManufacturer As System.Windows.Forms.ToolStripSeparator
+End Class

@@ -1,0 +1,505 @@
+Partial Public Class Form_BrasaRio
+    Inherits System.Windows.Forms.Form
+
+#Region "Menustrip - Extra"
+    ''' <summary>
+    ''' Loads one or more equipment files. Each file is appended to geraetschaft, and each combo box
+    ''' only gets the entries that file added.
+    ''' </summary>
+    Private Sub LoadEquipmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadEquipmentToolStripMenuItem.Click
+
+        Dim savedAnzahlTeleskope, savedAnzahlOkulare, savedAnzahlbarlows,
+        savedAnzahlCamera As Integer
+
+        Dim loadEquipmentDialog As New OpenFileDialog()
+
+        Dim loadEquipmentDateien() As String
+        Dim AnzahlGeladeneDateien As Integer
+        Dim i As Integer
+        Dim j As Integer
+
+        loadEquipmentDialog.Title = Label_SelectOneOrMoreFiles.Text
+        loadEquipmentDialog.Multiselect = True
+
+        loadEquipmentDialog.InitialDirectory = CM_InitialDirectory
+        loadEquipmentDialog.Filter = "All files (*.*)|*.*|Equipment files (*.equ)|*.equ"
+        loadEquipmentDialog.FilterIndex = 2
+        loadEquipmentDialog.RestoreDirectory = True
+
+        ' An empty WORKDIR value falls back to CM_InitialDirectory.
+        Dim workingDir As String = regMgr.getSubKey("WORKDIR")
+        If workingDir = "" Then
+            loadEquipmentDialog.InitialDirectory = CM_InitialDirectory
+        Else
+            loadEquipmentDialog.InitialDirectory = workingDir
+        End If
+
+        TextBox_WorkingDir.Text = loadEquipmentDialog.InitialDirectory
+
+        loadEquipmentDialog.ShowDialog()
+
+
+        ' An empty FileNames array has an upper bound of -1, so the loop below does not run when
+        ' no file comes back.
+        AnzahlGeladeneDateien = loadEquipmentDialog.FileNames.GetUpperBound(0)
+        loadEquipmentDateien = loadEquipmentDialog.FileNames()
+
+        For i = 0 To AnzahlGeladeneDateien
+            ' The counts are taken before each file so the insert loops below add only the entries
+            ' this file appended.
+            savedAnzahlTeleskope = geraetschaft.m_loadedTelescopes
+            savedAnzahlOkulare = geraetschaft.m_loadedEyepieces
+            savedAnzahlbarlows = geraetschaft.m_loadedBarlows
+            savedAnzahlCamera = geraetschaft.m_loadedCameras
+
+            ' An empty name shows the message and skips the file.
+            If loadEquipmentDateien(i) <> "" Then
+                geraetschaft.LoadEquipmentTypes(loadEquipmentDateien(i))
+                geraetschaft.LoadTypes()
+
+                ' Each count must lie within the bar's Minimum..Maximum, or setting Value throws
+                ' ArgumentOutOfRangeException.
+                ProgressBar_LoadedTelescopes.Value = geraetschaft.loadedTelescopes
+                Label_CountTelescopes.Text = geraetschaft.loadedTelescopes
+
+                ProgressBar_LoadedCameras.Value = geraetschaft.loadedCameras
+                Label_CountCameras.Text = geraetschaft.loadedCameras
+
+                ProgressBar_LoadedBarlows.Value = geraetschaft.loadedBarlows
+                Label_CountBarlows.Text = geraetschaft.loadedBarlows
+
+                ProgressBar_LoadedEyepieces.Value = geraetschaft.loadedEyepieces
+                Label_CountEyepieces.Text = geraetschaft.loadedEyepieces
+
+                ' insert the model strings to the comboboxes
+                ' Telescopes
+                For j = savedAnzahlTeleskope + 1 To geraetschaft.m_loadedTelescopes
+                    ' Inserting at j - 1 keeps combo position equal to catalogue index minus one.
+                    ' Every handler relies on this by reading SelectedIndex + 1.
+                    ComboBox_SelectedTelescopeModel.Items.Insert(j - 1, geraetschaft.m_Telescope(j).m_model)
+                Next j
+                ' Eyepieces
+                For j = savedAnzahlOkulare + 1 To geraetschaft.m_loadedEyepieces
+                    ComboBox_SelectedEyepieceModel.Items.Insert(j - 1, geraetschaft.m_Eyepiece(j).m_model)
+                Next j
+                ' Barlows
+                For j = savedAnzahlbarlows + 1 To geraetschaft.m_loadedBarlows
+                    ComboBox_SelectedBarlowModel.Items.Insert(j - 1, geraetschaft.m_Barlow(j).m_model)
+                Next j
+                ' Cameras
+                For j = savedAnzahlCamera + 1 To geraetschaft.m_loadedCameras
+                    ComboBox_SelectedCameraModel.Items.Insert(j - 1, geraetschaft.m_Camera(j).m_model)
+                Next j
+
+                ' The text is appended, so the box grows by one block per loaded file.
+                TextBox_EquipmentTypes.Text = TextBox_EquipmentTypes.Text & geraetschaft.String_EquipmentTypes
+
+                ' This stores the file path itself, and the last valid file of the batch is what
+                ' remains.
+                regMgr.setSubKey("WORKDIR", loadEquipmentDateien(i))
+
+            Else
+                MsgBox("Please, load an equipment file to proceed", MsgBoxStyle.Information)
+            End If
+        Next i
+        ' The labels are set once, after all files have been processed.
+        setComboBoxLabels()
+
+    End Sub
+
+    Private Sub AboutBrasaRioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutBrasaRioToolStripMenuItem.Click
+
+        Form_AboutBox_BrasaRio.ShowDialog()
+
+    End Sub
+
+    Private Sub VisitCynelixRoofObservatoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisitCynelixRoofObservatoryToolStripMenuItem.Click
+
+        Form_WebBrowser.Show()
+
+    End Sub
+
+#End Region
+
+#Region "Clipboard Functions"
+
+    ''' <summary>
+    ''' An empty txt drops the whole line, title included. An empty titel only omits the prefix. For
+    ''' example, ("Aperture [mm]", "200") adds "Aperture [mm]: 200" plus a line break.
+    ''' </summary>
+    Public Sub addToClipboard(ByVal titel As String, ByVal txt As String)
+        Dim line As String = ""
+        If txt <> "" Then
+            If titel <> "" Then
+                line = line & titel & ": "
+            End If
+            line = line & txt & vbNewLine
+
+            ablage = ablage & line
+        End If
+    End Sub
+
+
+    Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click
+
+        ' Clearing first stops a second copy from repeating the previous text.
+        ablage = ""
+
+        addToClipboard("Software", My.Application.Info.Title)
+        ' The version string is never empty, so ablage is never empty at SetText, which rejects an
+        ' empty string.
+        addToClipboard("Version ", My.Application.Info.Version.ToString)
+        addToClipboard("", My.Application.Info.Copyright)
+        addToClipboard("Working directory", TextBox_WorkingDir.Text)
+        ' Only sections whose equipment has been selected are written.
+        If (telescopeSelected) Then
+            ' " " is passed instead of "" because addToClipboard drops empty text. Without it, the
+            ' separator line and the section headers would vanish.
+            addToClipboard("", " ")
+            addToClipboard("=== TELESCOPE ===", " ")
+            addToClipboard("Model", ComboBox_SelectedTelescopeModel.Text)
+            addToClipboard("Manufacturer", TextBox_SelectedTelescopeManufacturer.Text)
+            addToClipboard("Type", TextBox_SelectedTelescopeType.Text)
+            addToClipboard("Subtype", TextBox_SelectedTelescopeSubtype.Text)
+            addToClipboard("Aperture [mm]", TextBox_SelectedTelescopeAperture.Text)
+            addToClipboard("Lenses", TextBox_SelectedTelescopeLenses.Text)
+            addToClipboard("Weight [g]", TextBox_SelectedTelescopeWeigth.Text)
+            addToClipboard("Lense groups", TextBox_SelectedTelescopeLenseGroups.Text)
+            addToClipboard("Focal length", TextBox_SelectedTelescopeFocalLength.Text)
+            addToClipboard("Focal ratio [mm]", TextBox_SelectedTelescopeFocalRatio.Text)
+            addToClipboard("Limited magnitude", TextBox_SelectedTelescopeLimMag.Text)
+            addToClipboard("Light gathering [x]", TextBox_LightGathering.Text)
+            addToClipboard("Okular Min. Focal Length [mm]", TextBox_SelectedTelescopeMinOcularFocalLength.Text)
+            addToClipboard("Okular Max. Focal Length [mm]", TextBox_SelectedTelescopeMaxOcularFocalLength.Text)
+            addToClipboard("Resolution (Rayleigh)", TextBox_SelectedTelescopeResRayleigh.Text)
+            addToClipboard("Resolution (Dawes)", TextBox_SelectedTelescopeResDawes.Text)
+            addToClipboard("Critical Focus Zone [mu]", TextBox_SelectedTelescopeCFZ.Text)
+        End If
+        If (barlowSelected) Then
+            addToClipboard("", " ")
+            addToClipboard("=== BARLOW/REDUCER ===", " ")
+            addToClipboard("Model", ComboBox_SelectedBarlowModel.Text)
+            addToClipboard("Manufacturer", TextBox_SelectedBarlowManufacturer.Text)
+            addToClipboard("Type", TextBox_SelectedBarlowType.Text)
+            addToClipboard("Subtype", TextBox_SelectedBarlowSubtype.Text)
+            addToClipboard("Lenses", TextBox_SelectedBarlowLenses.Text)
+            addToClipboard("Lense groups", TextBox_SelectedBarlowLenseGroups.Text)
+            addToClipboard("Weigth [g]", TextBox_SelectedBarlowWeigth.Text)
+            addToClipboard("Multiplier [times]", TextBox_SelectedBarlowMultiplier.Text)
+        End If
+        If (eyepieceSelected) Then
+            addToClipboard("", " ")
+            addToClipboard("=== EYEPIECE ===", " ")
+            addToClipboard("Model", ComboBox_SelectedEyepieceModel.Text)
+            addToClipboard("Manufacturer", TextBox_SelectedEyepieceManufacturer.Text)
+            addToClipboard("Focal Length [mm]", TextBox_SelectedEyepieceFocalLength.Text)
+            addToClipboard("Weigth [g]", TextBox_SelectedEyepieceWeight.Text)
+            addToClipboard("Lenses", TextBox_SelectedEyepieceLenses.Text)
+            addToClipboard("Lense Groups", TextBox_SelectedEyepieceLenseGroups.Text)
+            addToClipboard("Type", TextBox_SelectedEyepieceType.Text)
+            addToClipboard("Subtype", TextBox_SelectedEyepieceSubtype.Text)
+            addToClipboard("FOV", TextBox_SelectedEyepieceFOV.Text)
+            ' The numeric value is converted to text implicitly for the String parameter. The same
+            ' applies to the NumericUpDown values.
+            addToClipboard("Magnification", ProgressBar_Magnification.Value)
+            addToClipboard("Stars visible", TextBox_Stars.Text)
+            addToClipboard("Your birth year", NumericUpDown_YearOfBirth.Value)
+            addToClipboard("Your eye pupil [mm]", TextBox_EyePupil.Text)
+            addToClipboard("Exit pupil [mm]", TextBox_ExitPupil.Text)
+            addToClipboard("FOV [deg]", TextBox_VisualFOV_deg.Text)
+            addToClipboard("FOV [dec]", TextBox_VisualFOV_dec.Text)
+        End If
+        If (cameraSelected) Then
+            addToClipboard("", " ")
+            addToClipboard("=== CAMERA ===", " ")
+            addToClipboard("Manufacturer", TextBox_SelectedCameraManufacturer.Text)
+            addToClipboard("Model", ComboBox_SelectedCameraModel.Text)
+            addToClipboard("Binning", ComboBox_BinningMax.Text)
+            addToClipboard("Color chip [yes/no]", TextBox_SelectedCameraColorchip.Text)
+            addToClipboard("Cooling capability [°C under ambient temp.]",
+                           TextBox_SelectedCameraCooling.Text)
+            addToClipboard("Weight", TextBox_SelectedCameraWeight.Text)
+            addToClipboard("Pixel size [x*y]",
+                           TextBox_SelectedCameraPixelSizeX.Text & "  x " & TextBox_SelectedCameraPixelSizeY.Text)
+            addToClipboard("Chip size [x*y]",
+                           TextBox_SelectedCameraChipSizeXPixel.Text & " x " & TextBox_SelectedCameraChipSizeYPixel.Text)
+            addToClipboard("Chip diagonal [mm]", TextBox_SelectedCameraChipDiagonal.Text)
+            addToClipboard("Chip surface [qmm]", TextBox_SelectedCameraChipSurface.Text)
+            addToClipboard("Full Well Capacity [e-]", TextBox_SelectedCameraFWC.Text)
+            addToClipboard("Gain", TextBox_SelectedCameraSystemGain.Text)
+            addToClipboard("Star magnitudes on the same FOV [mag]", TextBox_SelectedCameraSupMagOnSameFOV.Text)
+            addToClipboard("Camera dynamics [grayscales]", TextBox_SelectedCameraDynamics.Text)
+            addToClipboard("Converter needed [bit]", TextBox_SelectedCameraADConverterNeeded.Text)
+            addToClipboard("Wavelength [nm]", NumericUpDown_WaveLength.Value)
+            addToClipboard("Telescope illumination power", TextBox_Illumination_Telescope.Text)
+            addToClipboard("Optimal ADU for flat fields", TextBox_ADUValueForFlat.Text)
+            addToClipboard("FOV", TextBox_FOVCCD.Text)
+            addToClipboard("Image scale", TextBox_CCDImageScale.Text)
+            addToClipboard("Photo dimensions [pixel]", TextBox_Photo_Dimensions.Text)
+        End If
+
+        My.Computer.Clipboard.SetText(ablage)
+    End Sub
+
+#End Region
+
+#Region "Eyepiece"
+
+    Private Sub ComboBox_SelectedEyepiece_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_SelectedEyepieceModel.SelectedIndexChanged
+        ' The flag is set before any field is read, so later telescope changes recompute the
+        ' eyepiece results.
+        eyepieceSelected = True
+
+        ' SelectedIndex + 1 converts the zero-based combo position into the catalogue index, which
+        ' starts at 1.
+        TextBox_SelectedEyepieceManufacturer.Text = _
+            geraetschaft.m_Eyepiece(ComboBox_SelectedEyepieceModel.SelectedIndex + 1).m_manufacturer
+
+        TextBox_SelectedEyepieceWeight.Text = _
+            geraetschaft.m_Eyepiece(ComboBox_SelectedEyepieceModel.SelectedIndex + 1).m_weight
+
+        TextBox_SelectedEyepieceType.Text = _
+            friendlyNameOfLenseType(geraetschaft.m_Eyepiece(ComboBox_SelectedEyepieceModel.SelectedIndex + 1).m_type)
+
+        TextBox_SelectedEyepieceSubtype.Text = _
+            geraetschaft.m_Eyepiece(ComboBox_SelectedEyepieceModel.SelectedIndex + 1).m_subtype
+
+        TextBox_SelectedEyepieceFocalLength.Text = _
+            geraetschaft.m_Eyepiece(ComboBox_SelectedEyepieceModel.SelectedIndex + 1).m_focallength
+
+        TextBox_SelectedEyepieceLenses.Text = _
+            geraetschaft.m_Eyepiece(ComboBox_SelectedEyepieceModel.SelectedIndex + 1).m_countOfLenses
+
+        TextBox_SelectedEyepieceLenseGroups.Text = _
+            geraetschaft.m_Eyepiece(ComboBox_SelectedEyepieceModel.SelectedIndex + 1).m_countOfLensgroups
+
+        TextBox_SelectedEyepieceFOV.Text = _
+            geraetschaft.m_Eyepiece(ComboBox_SelectedEyepieceModel.SelectedIndex + 1).fov
+
+        ' The manufacturer menu is enabled only when the entry has a non-empty m_internet value.
+        If geraetschaft.m_Eyepiece(ComboBox_SelectedEyepieceModel.SelectedIndex + 1).m_internet <> "" Then
+            ContextMenuStrip_EyepieceManufacturer.Enabled = True
+        Else
+            ContextMenuStrip_EyepieceManufacturer.Enabled = False
+        End If
+
+        ' The visual results depend on the eyepiece, so they are recalculated after every eyepiece
+        ' change.
+        CalcVisualWorkResults()
+
+    End Sub
+
+#End Region
+
+#Region "Barlow"
+
+    ''' <summary>
+    ''' Returns the telescope focal length, scaled by the Barlow or reducer multiplier when one is
+    ''' in use. For example, 1000 mm with a 2x Barlow gives 2000 mm, and with a 0.5x reducer gives
+    ''' 500 mm. It reads the selected telescope, so callers need a telescope selection.
+    ''' </summary>
+    Private Function calcFocallengthTelescopeWithBarlow() As Single
+        Dim multiply As Single = 1
+
+        ' Both conditions are needed. A ticked box without a chosen Barlow leaves the factor at 1.
+        If CheckBox_BarlowUsed.Checked And barlowSelected Then
+            multiply = _
+                geraetschaft.m_Barlow(ComboBox_SelectedBarlowModel.SelectedIndex + 1).m_multiplier
+
+        Else
+            multiply = 1
+        End If
+        Return multiply * _
+            geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_focallength
+
+    End Function
+
+
+#End Region
+
+#Region "Telescope"
+
+    Private Sub CalcTelescopeResults()
+        ' Without a telescope selection there is no catalogue entry to read, so nothing is
+        ' updated.
+        If ComboBox_SelectedTelescopeModel.SelectedIndex > -1 Then
+
+            ' Every value in this method uses the Barlow-scaled focal length, so it can be rerun
+            ' whenever that factor changes.
+            TextBox_SelectedTelescopeFocalLength.Text = calcFocallengthTelescopeWithBarlow()
+
+            ' The focal ratio is stored on the telescope entry first, because the CFZ line below
+            ' reads it back from there.
+            geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_oeffnungVerhaelt _
+                = calcFocalRatio(calcFocallengthTelescopeWithBarlow(), _
+                geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_aperture)
+
+            TextBox_SelectedTelescopeFocalRatio.Text = _
+                keepDecPos(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_oeffnungVerhaelt, 1)
+
+            TextBox_SelectedTelescopeCFZ.Text = keepDecPos(calcCriticalFocusZone( _
+                geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_oeffnungVerhaelt), 2)
+
+            ' Max Okkularbrennweite
+            geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_maxOkBrennweite _
+                = calcMaxEyepieceFocalLength(calcFocallengthTelescopeWithBarlow() /
+                geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_aperture)
+
+            ' The maximum eyepiece focal length above was computed from focal length divided by
+            ' aperture. For example, 2000 mm / 200 mm passes 10.
+            TextBox_SelectedTelescopeMaxOcularFocalLength.Text = keepDecPos(geraetschaft. _
+                                   m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1). _
+                                   m_maxOkBrennweite, 1)
+
+            ' min. Okkularbrennweite
+            geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_minOkBrennweite _
+                = calcMinEyepieceFocalLength(calcFocallengthTelescopeWithBarlow(),
+                geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_maxvergr)
+
+            ' This depends on m_maxvergr, which the telescope handler sets through
+            ' calcMaxMagnification before calling this method.
+            TextBox_SelectedTelescopeMinOcularFocalLength.Text = keepDecPos(geraetschaft. _
+                                   m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1). _
+                                   m_minOkBrennweite, 1)
+
+            ' The result depends on the wavelength control as well as aperture and scaled focal
+            ' length.
+            TextBox_Illumination_Telescope.Text = lichtstaerke(CType(NumericUpDown_WaveLength.Value, Single), _
+                                        geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex +
+                                                          1).m_aperture, calcFocallengthTelescopeWithBarlow())
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Fills the telescope fields and then derives the values in a fixed order. Maximum
+    ''' magnification must come before CalcTelescopeResults, and that call must come before minimum
+    ''' magnification, because each step reads fields stored by the previous one.
+    ''' </summary>
+    Private Sub ComboBox_SelectedTelescopeModel_SelectedIndexChanged(
+        ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles ComboBox_SelectedTelescopeModel.SelectedIndexChanged
+
+        telescopeSelected = True
+        TextBox_SelectedTelescopeManufacturer.Text = _
+            geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_manufacturer
+
+        TextBox_SelectedTelescopeWeigth.Text = _
+            geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_weight
+
+        TextBox_SelectedTelescopeType.Text = _
+            geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_type
+
+        TextBox_SelectedTelescopeSubtype.Text = _
+            friendlyNameOfTelType(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_subtype)
+
+        TextBox_SelectedTelescopeLenses.Text = _
+            geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_countOfLenses
+
+        TextBox_SelectedTelescopeLenseGroups.Text = _
+            geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_countOfLensgroups
+
+        TextBox_SelectedTelescopeAperture.Text = _
+            geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_aperture
+
+        ' max vergr berechnen
+        Call calcMaxMagnification(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1))
+
+        ' m_maxvergr is converted to an Integer for the bar's bounds and shown as a whole number.
+        ProgressBar_Magnification.Maximum =
+            geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_maxvergr
+
+        Label_MagnificationMax.Text = _
+            keepDecPos(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1). _
+                      m_maxvergr, 0)
+
+        'Focallength/Ratio/CFZ/TeleskopAusloeser/Okularbrennweite/Vergroesserung berechnen
+        Call CalcTelescopeResults()
+
+        ' rayleigh resolution
+        geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_trennRayleigh _
+            = calcSeparationRayleigh(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex +
+                                                   1).m_aperture)
+
+        TextBox_SelectedTelescopeResRayleigh.Text = _
+            keepDecPos(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1). _
+                      m_trennRayleigh, 2)
+
+        ' dawes resolution
+        geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_trennDawes _
+            = calcSeparationDawes(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_aperture)
+
+        TextBox_SelectedTelescopeResDawes.Text = _
+            keepDecPos(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1). _
+                      m_trennDawes, 2)
+
+        'min vergr
+        geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_minvergr _
+            = calcMinMagnification( _
+            CInt(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_focallength), _
+            CInt(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_maxOkBrennweite))
+
+        ' Minimum magnification reads m_maxOkBrennweite, which CalcTelescopeResults has just
+        ' stored. It uses the unscaled m_focallength. CInt rounds both inputs to whole numbers,
+        ' with halves going to the even value.
+        ProgressBar_Magnification.Minimum = _
+            geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_minvergr
+
+        Label_MagnificationMin.Text = keepDecPos(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1). _
+                      m_minvergr, 0)
+
+        ' Value is moved to the new Minimum after both bounds change, so the bar starts at the
+        ' lowest magnification of this telescope.
+        ProgressBar_Magnification.Value = ProgressBar_Magnification.Minimum
+
+        'limiting magnitude
+        geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_limitMagnitude _
+         = calcLimitMagnitude(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_aperture)
+
+        TextBox_SelectedTelescopeLimMag.Text = _
+            keepDecPos(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1). _
+                      m_limitMagnitude, 1)
+
+        'stars visible
+        Dim n As Integer = calcStars(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_limitMagnitude)
+        ' When calcStars returns -1, the stars box keeps its previous text.
+        If n <> -1 Then
+            Dim s As String = n
+            TextBox_Stars.Text = s
+        End If
+
+        ' Calc eyepiece work results
+        If eyepieceSelected = True Then
+            ' The eyepiece results depend on the telescope, so they are redone only if an eyepiece
+            ' has already been chosen. The same applies to the camera below.
+            CalcVisualWorkResults()
+        End If
+
+        If cameraSelected = True Then
+            CalcCCDWorkResults()
+        End If
+
+        TextBox_LightGathering.Text = _
+            keepDecPos(calcLightGathering(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1). _
+                      m_aperture), 0)
+
+        ' The wavelength control is enabled only once a telescope provides the aperture and focal
+        ' length used for illumination.
+        NumericUpDown_WaveLength.Enabled = True
+
+
+        ' The manufacturer menu is enabled only when the telescope entry has a non-empty
+        ' m_internet value.
+        If geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_internet <> "" Then
+            ContextMenuStrip_TelescopeManufacturer.Enabled = True
+        Else
+            ContextMenuStrip_TelescopeManufacturer.Enabled = False
+        End If
+
+    End Sub
+
+#End Region
+
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Layout, fixed border and half opacity are set in the designer partial.
+''' </summary>
+Public Class Form_Photo_Dimensions
+
+End Class
