@@ -107,6 +107,24 @@ Partial Public Class Form_BrasaRio
 
     End Sub
 
+    ''' <summary>
+    ''' Shows the hidden "please select" text in each combo box that has entries but no choice.
+    ''' </summary>
+    Private Sub setComboBoxLabels()
+        If ComboBox_SelectedTelescopeModel.Items.Count > 0 And ComboBox_SelectedTelescopeModel.SelectedIndex = -1 Then
+            ComboBox_SelectedTelescopeModel.Text = Label_PleaseSelectATelescope.Text
+        End If
+        If ComboBox_SelectedBarlowModel.Items.Count > 0 And ComboBox_SelectedBarlowModel.SelectedIndex = -1 Then
+            ComboBox_SelectedBarlowModel.Text = Label_PleaseSelectABarlow.Text
+        End If
+        If ComboBox_SelectedEyepieceModel.Items.Count > 0 And ComboBox_SelectedEyepieceModel.SelectedIndex = -1 Then
+            ComboBox_SelectedEyepieceModel.Text = Label_PleaseSelectAnEyepiece.Text
+        End If
+        If ComboBox_SelectedCameraModel.Items.Count > 0 And ComboBox_SelectedCameraModel.SelectedIndex = -1 Then
+            ComboBox_SelectedCameraModel.Text = Label_PleaseSelectACamera.Text
+        End If
+    End Sub
+
     Private Sub AboutBrasaRioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutBrasaRioToolStripMenuItem.Click
 
         Form_AboutBox_BrasaRio.ShowDialog()
@@ -287,6 +305,45 @@ Partial Public Class Form_BrasaRio
         ' change.
         CalcVisualWorkResults()
 
+    End Sub
+
+    ''' <summary>
+    ''' Magnification, pupils and true field of the chosen telescope (with Barlow) and eyepiece.
+    ''' Does nothing until both are chosen.
+    ''' </summary>
+    Private Sub CalcVisualWorkResults()
+        If telescopeSelected And eyepieceSelected Then
+            Dim eyepiece As Class_Eyepiece = geraetschaft.m_Eyepiece(ComboBox_SelectedEyepieceModel.SelectedIndex + 1)
+            Dim magnification As Single = calcFocallengthTelescopeWithBarlow() / eyepiece.m_focallength
+
+            TextBox_Magnification.Text = keepDecPos(magnification, 1)
+            ' Value must lie within the bar's Minimum..Maximum.
+            ProgressBar_Magnification.Value = Math.Min(Math.Max(CInt(magnification), _
+                ProgressBar_Magnification.Minimum), ProgressBar_Magnification.Maximum)
+
+            ' The eye pupil shrinks from 7 mm by 0.05 mm a year beyond the age of 30.
+            Dim age As Integer = Now.Year - NumericUpDown_YearOfBirth.Value
+            Dim eyePupil As Single = 7
+            If age > 30 Then eyePupil = 7 - 0.05 * (age - 30)
+            TextBox_EyePupil.Text = keepDecPos(eyePupil, 1)
+
+            Dim exitPupil As Single = _
+                geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_aperture / magnification
+            TextBox_ExitPupil.Text = keepDecPos(exitPupil, 2)
+            If exitPupil > eyePupil Then
+                SuggestionExitPupil = "The exit pupil is larger than your eye pupil: light is lost."
+            ElseIf exitPupil < 0.5 Then
+                SuggestionExitPupil = "The exit pupil is under 0.5 mm: the image is dim and blurred."
+            Else
+                SuggestionExitPupil = "The exit pupil fits your eye pupil."
+            End If
+            ToolTip_ExitPupil.SetToolTip(TextBox_ExitPupil, SuggestionExitPupil)
+
+            Dim trueField As Single = eyepiece.fov / magnification
+            TextBox_VisualFOV_dec.Text = keepDecPos(trueField, 3)
+            Dim arcminutes As Integer = CInt(trueField * 60)
+            TextBox_VisualFOV_deg.Text = (arcminutes \ 60) & "° " & (arcminutes Mod 60) & "'"
+        End If
     End Sub
 
 #End Region
@@ -497,6 +554,35 @@ Partial Public Class Form_BrasaRio
             ContextMenuStrip_TelescopeManufacturer.Enabled = False
         End If
 
+    End Sub
+
+#End Region
+
+#Region "Camera"
+
+    ''' <summary>
+    ''' Image scale, field of view, oversampling and photo size of the chosen camera on the chosen
+    ''' telescope (with Barlow), at the chosen binning. Does nothing until both are chosen.
+    ''' </summary>
+    Private Sub CalcCCDWorkResults()
+        If telescopeSelected And cameraSelected Then
+            Dim camera As Class_Camera = geraetschaft.m_Camera(ComboBox_SelectedCameraModel.SelectedIndex + 1)
+            Dim focallength As Single = calcFocallengthTelescopeWithBarlow()
+            ' Binning n x n sits at index n - 1; without a choice the binning is 1.
+            Dim binning As Integer = Math.Max(ComboBox_BinningMax.SelectedIndex + 1, 1)
+
+            CCDImageScaleXY_Sng = 206.265 * camera.m_pixelSizeX * binning / focallength
+            TextBox_CCDImageScale.Text = keepDecPos(CCDImageScaleXY_Sng, 2)
+
+            FOVCCDWidth_Sng = camera.m_chipSizeXPixel * camera.m_pixelSizeX * 206.265 / focallength / 60
+            FOVCCDHeight_Sng = camera.m_chipSizeYPixel * camera.m_pixelSizeY * 206.265 / focallength / 60
+            TextBox_FOVCCD.Text = keepDecPos(FOVCCDWidth_Sng, 1) & " x " & keepDecPos(FOVCCDHeight_Sng, 1)
+
+            TextBox_Oversampling.Text = keepDecPos(geraetschaft.m_Telescope( _
+                ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_trennDawes / CCDImageScaleXY_Sng, 2)
+
+            TextBox_Photo_Dimensions.Text = (camera.m_chipSizeXPixel \ binning) & " x " & (camera.m_chipSizeYPixel \ binning)
+        End If
     End Sub
 
 #End Region

@@ -1,0 +1,21 @@
+''' <summary>
+''' Shows the observatory's homepage, or a manufacturer's page that the main window asks for.
+''' </summary>
+Public Class Form_WebBrowser
+    ''' <summary>
+    ''' Placeholder address of the observatory's homepage.
+    ''' </summary>
+    Public Const HOMEPAGE As String = "https://example.com/"
+
+    Private Sub Form_WebBrowser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        showPage(HOMEPAGE)
+    End Sub
+
+    ''' <summary>
+    ''' The title names the address that the page comes from.
+    ''' </summary>
+    Public Sub showPage(ByVal address As String)
+        Me.Text = address
+        WebBrowser_Page.Navigate(address)
+    End Sub
+End Class

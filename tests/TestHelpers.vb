@@ -1,0 +1,45 @@
+' The windows share one X display, so the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Friend Module TestHelpers
+    Friend ReadOnly SampleFile As String =
+        IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Form_BrasaRio).Assembly.Location), "Sample.equ")
+
+    ''' <summary>
+    ''' Runs open, which shows a modal window, and hands that window to answer, which must close it.
+    ''' </summary>
+    Friend Sub WithModal(open As Action, answer As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                If dialog IsNot Nothing Then
+                    timer.Stop()
+                    answer(dialog)
+                End If
+            End Sub
+        timer.Start()
+        open()
+        timer.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' The main window as the program shows it, with the sample file chosen in File > Load
+    ''' equipment's dialog.
+    ''' </summary>
+    Friend Function MainWindowWithSample() As Form_BrasaRio
+        Dim window As New Form_BrasaRio
+        window.Show()
+        WithModal(Sub() window.LoadEquipmentToolStripMenuItem.PerformClick(),
+                  Sub(dialog)
+                      Dim controls = dialog.Controls.Cast(Of Control)()
+                      controls.First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text = "").Text = SampleFile
+                      controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                  End Sub)
+        Return window
+    End Function
+
+    Friend Function OpenWindow(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
+    End Function
+End Module
