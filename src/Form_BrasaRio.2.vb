@@ -1,6 +1,22 @@
 Partial Public Class Form_BrasaRio
     Inherits System.Windows.Forms.Form
 
+#Region "Form"
+
+    ''' <summary>
+    ''' Sets the program going: the registry manager, an empty catalogue, the working directory
+    ''' and the neutral status message.
+    ''' </summary>
+    Private Sub Form_BrasaRio_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        regMgr = New Class_RegistryManager
+        geraetschaft = New ModuleEquipmentTypes.Class_EquipmentTypes
+        TextBox_WorkingDir.Text = regMgr.getSubKey("WORKDIR")
+        If TextBox_WorkingDir.Text = "" Then TextBox_WorkingDir.Text = CM_InitialDirectory
+        ToolStripStatusLabel_Indicator.Text = MSG_NO_NEWS
+    End Sub
+
+#End Region
+
 #Region "Menustrip - Extra"
     ''' <summary>
     ''' Loads one or more equipment files. Each file is appended to geraetschaft, and each combo box
@@ -123,6 +139,10 @@ Partial Public Class Form_BrasaRio
         If ComboBox_SelectedCameraModel.Items.Count > 0 And ComboBox_SelectedCameraModel.SelectedIndex = -1 Then
             ComboBox_SelectedCameraModel.Text = Label_PleaseSelectACamera.Text
         End If
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
     End Sub
 
     Private Sub AboutBrasaRioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutBrasaRioToolStripMenuItem.Click

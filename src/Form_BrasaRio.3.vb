@@ -11,7 +11,7 @@ Partial Public Class Form_BrasaRio
 #Region "Eventhandler_Telescope_Details"
 
 
-    Private Sub ToolStripMenuItem_ShowInfo_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem_ShowInfo_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem_ShowInfo.Click
         Dim question As String = "About this telescope type"
         Dim answer As String = "No information is available"
 
@@ -61,8 +61,9 @@ Partial Public Class Form_BrasaRio
             End Select
 
         End If
-        ' The box is always shown, even with no selection or no matching subtype.
-        MsgBox(answer, MsgBoxStyle.Information, question)
+        ' The window is always shown, even with no selection or no matching subtype.
+        Form_TelescopeInfo.initWindowContents(question, answer)
+        Form_TelescopeInfo.ShowDialog()
     End Sub
 
 #Region "Indicator"
@@ -71,16 +72,16 @@ Partial Public Class Form_BrasaRio
     ''' Type and subtype boxes share the hint pair: entering shows that a popup exists, leaving
     ''' restores the neutral message.
     ''' </summary>
-    Private Sub TextBox_SelectedTelescopeType_MouseEnter(sender As System.Object, e As System.EventArgs)
+    Private Sub TextBox_SelectedTelescopeType_MouseEnter(sender As System.Object, e As System.EventArgs) Handles TextBox_SelectedTelescopeType.MouseEnter
         ToolStripStatusLabel_Indicator.Text = MSG_POPUP_AVAILABLE
     End Sub
-    Private Sub TextBox_SelectedTelescopeType_MouseLeave(sender As System.Object, e As System.EventArgs)
+    Private Sub TextBox_SelectedTelescopeType_MouseLeave(sender As System.Object, e As System.EventArgs) Handles TextBox_SelectedTelescopeType.MouseLeave
         ToolStripStatusLabel_Indicator.Text = MSG_NO_NEWS
     End Sub
-    Private Sub TextBox_SelectedTelescopeSubtype_MouseEnter(sender As System.Object, e As System.EventArgs)
+    Private Sub TextBox_SelectedTelescopeSubtype_MouseEnter(sender As System.Object, e As System.EventArgs) Handles TextBox_SelectedTelescopeSubtype.MouseEnter
         ToolStripStatusLabel_Indicator.Text = MSG_POPUP_AVAILABLE
     End Sub
-    Private Sub TextBox_SelectedTelescopeSubtype_MouseLeave(sender As System.Object, e As System.EventArgs)
+    Private Sub TextBox_SelectedTelescopeSubtype_MouseLeave(sender As System.Object, e As System.EventArgs) Handles TextBox_SelectedTelescopeSubtype.MouseLeave
         ToolStripStatusLabel_Indicator.Text = MSG_NO_NEWS
     End Sub
 
@@ -91,11 +92,11 @@ Partial Public Class Form_BrasaRio
 
 #Region "ExposureCalculator"
 
-    Private Sub Button_ExposureCalculator_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button_ExposureCalculator_Click(sender As System.Object, e As System.EventArgs) Handles Button_ExposureCalculator.Click
         invokeExposureCalculator()
     End Sub
 
-    Private Sub ExposureCalculatorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ExposureCalculatorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExposureCalculatorToolStripMenuItem.Click
         invokeExposureCalculator()
     End Sub
 

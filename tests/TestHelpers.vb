@@ -39,6 +39,24 @@ Friend Module TestHelpers
         Return window
     End Function
 
+    ''' <summary>
+    ''' Opens the exposure calculator from the camera tab's button and reads its title, whether the
+    ''' monochrome box is enabled and the three filter times for 100 s.
+    ''' </summary>
+    Friend Function ExposureCalculator(window As Form_BrasaRio) As Object()
+        Dim seen As Object() = Nothing
+        window.TabControl_WorkTheme.SelectedTab = window.TabPage_CCD
+        WithModal(Sub() window.Button_ExposureCalculator.PerformClick(),
+                  Sub(dialog)
+                      Dim calculator = CType(dialog, Form_ExposureCalculator)
+                      calculator.NumericUpDown_ExposureTime.Value = 100
+                      seen = {calculator.Text, calculator.GroupBox_MonochromeCameras.Enabled, calculator.TextBox_RedTime.Text,
+                              calculator.TextBox_GreenTime.Text, calculator.TextBox_BlueTime.Text}
+                      calculator.Close()
+                  End Sub)
+        Return seen
+    End Function
+
     Friend Function OpenWindow(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
     End Function
