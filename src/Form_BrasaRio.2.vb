@@ -145,6 +145,10 @@ Partial Public Class Form_BrasaRio
         Me.Close()
     End Sub
 
+    Private Sub RedScreenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedScreenToolStripMenuItem.Click
+        Form_RedScreen.Show()
+    End Sub
+
     Private Sub AboutBrasaRioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutBrasaRioToolStripMenuItem.Click
 
         Form_AboutBox_BrasaRio.ShowDialog()
@@ -331,7 +335,7 @@ Partial Public Class Form_BrasaRio
     ''' Magnification, pupils and true field of the chosen telescope (with Barlow) and eyepiece.
     ''' Does nothing until both are chosen.
     ''' </summary>
-    Private Sub CalcVisualWorkResults()
+    Private Sub CalcVisualWorkResults() Handles NumericUpDown_YearOfBirth.ValueChanged
         If telescopeSelected And eyepieceSelected Then
             Dim eyepiece As Class_Eyepiece = geraetschaft.m_Eyepiece(ComboBox_SelectedEyepieceModel.SelectedIndex + 1)
             Dim magnification As Single = calcFocallengthTelescopeWithBarlow() / eyepiece.m_focallength
@@ -392,11 +396,39 @@ Partial Public Class Form_BrasaRio
     End Function
 
 
+    Private Sub ComboBox_SelectedBarlowModel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_SelectedBarlowModel.SelectedIndexChanged
+        barlowSelected = True
+        Dim barlow As Class_Barlow = geraetschaft.m_Barlow(ComboBox_SelectedBarlowModel.SelectedIndex + 1)
+
+        TextBox_SelectedBarlowManufacturer.Text = barlow.m_manufacturer
+        TextBox_SelectedBarlowType.Text = barlow.m_type
+        TextBox_SelectedBarlowSubtype.Text = barlow.m_subtype
+        TextBox_SelectedBarlowLenses.Text = barlow.m_countOfLenses
+        TextBox_SelectedBarlowLenseGroups.Text = barlow.m_countOfLensgroups
+        TextBox_SelectedBarlowWeigth.Text = barlow.m_weight
+        TextBox_SelectedBarlowMultiplier.Text = barlow.m_multiplier
+
+        ContextMenuStrip_BarlowManufacturer.Enabled = barlow.m_internet <> ""
+
+        CheckBox_BarlowUsed_CheckedChanged(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' Recomputes everything that depends on the focal length, once a telescope is chosen.
+    ''' </summary>
+    Private Sub CheckBox_BarlowUsed_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_BarlowUsed.CheckedChanged
+        If telescopeSelected Then
+            CalcTelescopeResults()
+            CalcVisualWorkResults()
+            CalcCCDWorkResults()
+        End If
+    End Sub
+
 #End Region
 
 #Region "Telescope"
 
-    Private Sub CalcTelescopeResults()
+    Private Sub CalcTelescopeResults() Handles NumericUpDown_WaveLength.ValueChanged
         ' Without a telescope selection there is no catalogue entry to read, so nothing is
         ' updated.
         If ComboBox_SelectedTelescopeModel.SelectedIndex > -1 Then
@@ -580,16 +612,60 @@ Partial Public Class Form_BrasaRio
 
 #Region "Camera"
 
+    Private Sub ComboBox_SelectedCameraModel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_SelectedCameraModel.SelectedIndexChanged
+        cameraSelected = True
+        Dim camera As Class_Camera = geraetschaft.m_Camera(ComboBox_SelectedCameraModel.SelectedIndex + 1)
+
+        TextBox_SelectedCameraManufacturer.Text = camera.m_manufacturer
+        TextBox_SelectedCameraWeight.Text = camera.m_weight
+        TextBox_SelectedCameraColorchip.Text = camera.m_colorchip
+        TextBox_SelectedCameraCooling.Text = camera.m_cooling
+        TextBox_SelectedCameraPixelSizeX.Text = camera.m_pixelSizeX
+        TextBox_SelectedCameraPixelSizeY.Text = camera.m_pixelSizeY
+        TextBox_SelectedCameraChipSizeXPixel.Text = camera.m_chipSizeXPixel
+        TextBox_SelectedCameraChipSizeYPixel.Text = camera.m_chipSizeYPixel
+        TextBox_SelectedCameraFWC.Text = camera.m_fullwellcapacity
+        TextBox_SelectedCameraSystemGain.Text = camera.m_systemgain
+
+        TextBox_SelectedCameraChipDiagonal.Text = keepDecPos(Math.Sqrt(camera.m_chipSizeX ^ 2 + camera.m_chipSizeY ^ 2), 2)
+        TextBox_SelectedCameraChipSurface.Text = keepDecPos(camera.m_chipSizeX * camera.m_chipSizeY, 2)
+
+        ' Grey levels between the read noise and a full pixel, the bits an AD converter needs for
+        ' them, and the magnitudes that a single exposure spans.
+        Dim dynamics As Single = camera.m_fullwellcapacity / camera.m_readnoise
+        TextBox_SelectedCameraDynamics.Text = keepDecPos(dynamics, 0)
+        TextBox_SelectedCameraADConverterNeeded.Text = Math.Ceiling(Math.Log(dynamics, 2))
+        TextBox_SelectedCameraSupMagOnSameFOV.Text = keepDecPos(2.5 * Math.Log10(dynamics), 1)
+        ' A flat field is best exposed to half the full well.
+        TextBox_ADUValueForFlat.Text = keepDecPos(camera.m_fullwellcapacity / camera.m_systemgain / 2, 0)
+
+        ComboBox_BinningMax.Items.Clear()
+        For i As Integer = 1 To camera.m_binningmax
+            ComboBox_BinningMax.Items.Add(i & "x" & i)
+        Next i
+        If ComboBox_BinningMax.Items.Count > 0 Then ComboBox_BinningMax.SelectedIndex = 0
+
+        ContextMenuStrip_CameraManufacturer.Enabled = camera.m_internet <> ""
+
+        CalcCCDWorkResults()
+    End Sub
+
+    ''' <summary>
+    ''' Binning n x n sits at index n - 1; without a choice the binning is 1.
+    ''' </summary>
+    Private Function selectedBinning() As Integer
+        Return Math.Max(ComboBox_BinningMax.SelectedIndex + 1, 1)
+    End Function
+
     ''' <summary>
     ''' Image scale, field of view, oversampling and photo size of the chosen camera on the chosen
     ''' telescope (with Barlow), at the chosen binning. Does nothing until both are chosen.
     ''' </summary>
-    Private Sub CalcCCDWorkResults()
+    Private Sub CalcCCDWorkResults() Handles ComboBox_BinningMax.SelectedIndexChanged
         If telescopeSelected And cameraSelected Then
             Dim camera As Class_Camera = geraetschaft.m_Camera(ComboBox_SelectedCameraModel.SelectedIndex + 1)
             Dim focallength As Single = calcFocallengthTelescopeWithBarlow()
-            ' Binning n x n sits at index n - 1; without a choice the binning is 1.
-            Dim binning As Integer = Math.Max(ComboBox_BinningMax.SelectedIndex + 1, 1)
+            Dim binning As Integer = selectedBinning()
 
             CCDImageScaleXY_Sng = 206.265 * camera.m_pixelSizeX * binning / focallength
             TextBox_CCDImageScale.Text = keepDecPos(CCDImageScaleXY_Sng, 2)
@@ -603,6 +679,53 @@ Partial Public Class Form_BrasaRio
 
             TextBox_Photo_Dimensions.Text = (camera.m_chipSizeXPixel \ binning) & " x " & (camera.m_chipSizeYPixel \ binning)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Opens Form_Photo_Dimensions with its client area the size of a photo of the chosen camera
+    ''' at the chosen binning.
+    ''' </summary>
+    Private Sub ToolStripMenuItem_PhotoDimensions_Show_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_PhotoDimensions_Show.Click
+        If cameraSelected Then
+            Dim camera As Class_Camera = geraetschaft.m_Camera(ComboBox_SelectedCameraModel.SelectedIndex + 1)
+            Form_Photo_Dimensions.ClientSize = New Size(camera.m_chipSizeXPixel \ selectedBinning(), _
+                                                        camera.m_chipSizeYPixel \ selectedBinning())
+        End If
+        Form_Photo_Dimensions.Show()
+    End Sub
+
+    Private Sub ToolStripMenuItem_PhotoDimensions_SetColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_PhotoDimensions_SetColor.Click
+        If ColorDialog_Photo_Dimensions.ShowDialog() = DialogResult.OK Then
+            Form_Photo_Dimensions.BackColor = ColorDialog_Photo_Dimensions.Color
+        End If
+    End Sub
+
+#End Region
+
+#Region "Manufacturer homepages"
+
+    ''' <summary>
+    ''' Each Visit item is enabled only where the chosen entry has an internet address.
+    ''' </summary>
+    Private Sub visitManufacturer(ByVal address As String)
+        Form_WebBrowser.Show()
+        Form_WebBrowser.showPage(address)
+    End Sub
+
+    Private Sub ToolStripMenuItem_TelescopeManufacturer_Visit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_TelescopeManufacturer_Visit.Click
+        visitManufacturer(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_internet)
+    End Sub
+
+    Private Sub ToolStripMenuItem_BarlowManufacturer_Visit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_BarlowManufacturer_Visit.Click
+        visitManufacturer(geraetschaft.m_Barlow(ComboBox_SelectedBarlowModel.SelectedIndex + 1).m_internet)
+    End Sub
+
+    Private Sub ToolStripMenuItem_EyepieceManufacturer_Visit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_EyepieceManufacturer_Visit.Click
+        visitManufacturer(geraetschaft.m_Eyepiece(ComboBox_SelectedEyepieceModel.SelectedIndex + 1).m_internet)
+    End Sub
+
+    Private Sub ToolStripMenuItem_CameraManufacturer_Visit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_CameraManufacturer_Visit.Click
+        visitManufacturer(geraetschaft.m_Camera(ComboBox_SelectedCameraModel.SelectedIndex + 1).m_internet)
     End Sub
 
 #End Region
