@@ -43,6 +43,7 @@ Partial Class Form_AboutBox_BrasaRio
         Me.TextBox_Description.Name = "TextBox_Description"
         Me.TextBox_Description.ReadOnly = True
         Me.TextBox_Description.Size = New System.Drawing.Size(336, 80)
+        Me.TextBox_Description.TabStop = False
         Me.Button_OK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Button_OK.Location = New System.Drawing.Point(273, 196)
         Me.Button_OK.Name = "Button_OK"

@@ -310,6 +310,7 @@ Partial Class Form_BrasaRio
         Me.TextBox_SelectedTelescopeManufacturer.Size = New Size(304, 20)
         Me.TextBox_SelectedTelescopeManufacturer.ReadOnly = True
         Me.TextBox_SelectedTelescopeManufacturer.ContextMenuStrip = Me.ContextMenuStrip_TelescopeManufacturer
+        Me.TextBox_SelectedTelescopeManufacturer.ContextMenu = Nothing
         Me.Label_SelectedTelescopeType.Location = New Point(8, 77)
         Me.Label_SelectedTelescopeType.AutoSize = True
         Me.Label_SelectedTelescopeType.Text = "Type:"
@@ -317,6 +318,7 @@ Partial Class Form_BrasaRio
         Me.TextBox_SelectedTelescopeType.Size = New Size(304, 20)
         Me.TextBox_SelectedTelescopeType.ReadOnly = True
         Me.TextBox_SelectedTelescopeType.ContextMenuStrip = Me.ContextMenuStrip_TelescopeType
+        Me.TextBox_SelectedTelescopeType.ContextMenu = Nothing
         Me.Label_SelectedTelescopeSubtype.Location = New Point(8, 103)
         Me.Label_SelectedTelescopeSubtype.AutoSize = True
         Me.Label_SelectedTelescopeSubtype.Text = "Subtype:"
@@ -324,6 +326,7 @@ Partial Class Form_BrasaRio
         Me.TextBox_SelectedTelescopeSubtype.Size = New Size(304, 20)
         Me.TextBox_SelectedTelescopeSubtype.ReadOnly = True
         Me.TextBox_SelectedTelescopeSubtype.ContextMenuStrip = Me.ContextMenuStrip_TelescopeType
+        Me.TextBox_SelectedTelescopeSubtype.ContextMenu = Nothing
         Me.Label_SelectedTelescopeAperture.Location = New Point(8, 129)
         Me.Label_SelectedTelescopeAperture.AutoSize = True
         Me.Label_SelectedTelescopeAperture.Text = "Aperture [mm]:"
@@ -529,6 +532,7 @@ Partial Class Form_BrasaRio
         Me.TextBox_SelectedBarlowManufacturer.Size = New Size(302, 20)
         Me.TextBox_SelectedBarlowManufacturer.ReadOnly = True
         Me.TextBox_SelectedBarlowManufacturer.ContextMenuStrip = Me.ContextMenuStrip_BarlowManufacturer
+        Me.TextBox_SelectedBarlowManufacturer.ContextMenu = Nothing
         Me.Label_SelectedBarlowType.Location = New Point(8, 103)
         Me.Label_SelectedBarlowType.AutoSize = True
         Me.Label_SelectedBarlowType.Text = "Type:"
@@ -598,6 +602,7 @@ Partial Class Form_BrasaRio
         Me.TextBox_SelectedEyepieceManufacturer.Size = New Size(302, 20)
         Me.TextBox_SelectedEyepieceManufacturer.ReadOnly = True
         Me.TextBox_SelectedEyepieceManufacturer.ContextMenuStrip = Me.ContextMenuStrip_EyepieceManufacturer
+        Me.TextBox_SelectedEyepieceManufacturer.ContextMenu = Nothing
         Me.Label_SelectedEyepieceType.Location = New Point(8, 77)
         Me.Label_SelectedEyepieceType.AutoSize = True
         Me.Label_SelectedEyepieceType.Text = "Type:"
@@ -672,6 +677,7 @@ Partial Class Form_BrasaRio
         Me.TextBox_SelectedCameraManufacturer.Size = New Size(200, 20)
         Me.TextBox_SelectedCameraManufacturer.ReadOnly = True
         Me.TextBox_SelectedCameraManufacturer.ContextMenuStrip = Me.ContextMenuStrip_CameraManufacturer
+        Me.TextBox_SelectedCameraManufacturer.ContextMenu = Nothing
         Me.Label_SelectedCameraWeight.Location = New Point(8, 39)
         Me.Label_SelectedCameraWeight.AutoSize = True
         Me.Label_SelectedCameraWeight.Text = "Weight [g]:"
@@ -838,6 +844,7 @@ Partial Class Form_BrasaRio
         Me.TextBox_Photo_Dimensions.Size = New Size(200, 20)
         Me.TextBox_Photo_Dimensions.ReadOnly = True
         Me.TextBox_Photo_Dimensions.ContextMenuStrip = Me.ContextMenuStrip_Photo_Dimensions
+        Me.TextBox_Photo_Dimensions.ContextMenu = Nothing
         Me.GroupBox_Illumination.Controls.Add(Me.Label_WaveLength)
         Me.GroupBox_Illumination.Controls.Add(Me.NumericUpDown_WaveLength)
         Me.GroupBox_Illumination.Controls.Add(Me.Label_Illumination_Telescope)
