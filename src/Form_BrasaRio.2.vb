@@ -639,15 +639,18 @@ Partial Public Class Form_BrasaRio
         ' A flat field is best exposed to half the full well.
         TextBox_ADUValueForFlat.Text = keepDecPos(camera.m_fullwellcapacity / camera.m_systemgain / 2, 0)
 
+        ContextMenuStrip_CameraManufacturer.Enabled = camera.m_internet <> ""
+
         ComboBox_BinningMax.Items.Clear()
         For i As Integer = 1 To camera.m_binningmax
             ComboBox_BinningMax.Items.Add(i & "x" & i)
         Next i
-        If ComboBox_BinningMax.Items.Count > 0 Then ComboBox_BinningMax.SelectedIndex = 0
-
-        ContextMenuStrip_CameraManufacturer.Enabled = camera.m_internet <> ""
-
-        CalcCCDWorkResults()
+        If ComboBox_BinningMax.Items.Count > 0 Then
+            ' Choosing the first binning computes the CCD results.
+            ComboBox_BinningMax.SelectedIndex = 0
+        Else
+            CalcCCDWorkResults()
+        End If
     End Sub
 
     ''' <summary>
