@@ -124,4 +124,35 @@ Public Class MainWindowTests
             Assert.Equal({"Exposure calculator - Default", True, "100", "100", "100"}, ExposureCalculator(window))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub HelpAboutShowsTheProgramsTitleVersionAndCompany()
+        Using window = MainWindowWithSample()
+            Dim seen As String() = Nothing
+            WithModal(Sub() window.AboutBrasaRioToolStripMenuItem.PerformClick(),
+                      Sub(dialog)
+                          Dim about = CType(dialog, Form_AboutBox_BrasaRio)
+                          seen = {about.Label_ProductName.Text, about.Label_Version.Text, about.Label_CompanyName.Text}
+                          about.Close()
+                      End Sub)
+            Assert.Equal({"BrasaRio", "Version 1.0.0.0", "Cynelix Roof Observatory"}, seen)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HelpVisitShowsTheObservatorysHomepage()
+        Using window = MainWindowWithSample()
+            window.VisitCynelixRoofObservatoryToolStripMenuItem.PerformClick()
+            Dim browser = OpenWindow(Of Form_WebBrowser)()
+            Assert.Equal(Form_WebBrowser.HOMEPAGE, browser.Text)
+            browser.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FileExitClosesTheWindow()
+        Dim window = MainWindowWithSample()
+        window.ExitToolStripMenuItem.PerformClick()
+        Assert.True(window.IsDisposed)
+    End Sub
 End Class
