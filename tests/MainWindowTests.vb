@@ -16,6 +16,17 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub CancellingTheFileDialogLoadsNothing()
+        Using window As New Form_BrasaRio
+            window.Show()
+            WithModal(Sub() window.LoadEquipmentToolStripMenuItem.PerformClick(),
+                      Sub(dialog) dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick())
+            Assert.Equal(0, window.ComboBox_SelectedTelescopeModel.Items.Count)
+            Assert.Equal("", window.TextBox_EquipmentTypes.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ChoosingATelescopeShowsItsValues()
         Using window = MainWindowWithSample()
             window.ComboBox_SelectedTelescopeModel.SelectedIndex = 0
@@ -122,6 +133,7 @@ Public Class MainWindowTests
     Public Sub TheExposureCalculatorOpensWithNeutralFactorsWithoutACamera()
         Using window = MainWindowWithSample()
             Assert.Equal({"Exposure calculator - Default", True, "100", "100", "100"}, ExposureCalculator(window))
+            Assert.Equal({"Exposure calculator - Default", True, "100", "100", "100"}, ExposureCalculator(window, viaMenu:=True))
         End Using
     End Sub
 

@@ -40,13 +40,14 @@ Friend Module TestHelpers
     End Function
 
     ''' <summary>
-    ''' Opens the exposure calculator from the camera tab's button and reads its title, whether the
-    ''' monochrome box is enabled and the three filter times for 100 s.
+    ''' Opens the exposure calculator from the camera tab's button or the View menu and reads its
+    ''' title, whether the monochrome box is enabled and the three filter times for 100 s.
     ''' </summary>
-    Friend Function ExposureCalculator(window As Form_BrasaRio) As Object()
+    Friend Function ExposureCalculator(window As Form_BrasaRio, Optional viaMenu As Boolean = False) As Object()
         Dim seen As Object() = Nothing
         window.TabControl_WorkTheme.SelectedTab = window.TabPage_CCD
-        WithModal(Sub() window.Button_ExposureCalculator.PerformClick(),
+        Dim opener As ToolStripItem = window.ExposureCalculatorToolStripMenuItem
+        WithModal(Sub() If viaMenu Then opener.PerformClick() Else window.Button_ExposureCalculator.PerformClick(),
                   Sub(dialog)
                       Dim calculator = CType(dialog, Form_ExposureCalculator)
                       calculator.NumericUpDown_ExposureTime.Value = 100
