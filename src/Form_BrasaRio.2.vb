@@ -661,6 +661,13 @@ Partial Public Class Form_BrasaRio
     End Function
 
     ''' <summary>
+    ''' The size in pixels of a photo that the camera takes at the chosen binning.
+    ''' </summary>
+    Private Function photoSize(ByVal camera As Class_Camera) As Size
+        Return New Size(camera.m_chipSizeXPixel \ selectedBinning(), camera.m_chipSizeYPixel \ selectedBinning())
+    End Function
+
+    ''' <summary>
     ''' Image scale, field of view, oversampling and photo size of the chosen camera on the chosen
     ''' telescope (with Barlow), at the chosen binning. Does nothing until both are chosen.
     ''' </summary>
@@ -680,7 +687,8 @@ Partial Public Class Form_BrasaRio
             TextBox_Oversampling.Text = keepDecPos(geraetschaft.m_Telescope( _
                 ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_trennDawes / CCDImageScaleXY_Sng, 2)
 
-            TextBox_Photo_Dimensions.Text = (camera.m_chipSizeXPixel \ binning) & " x " & (camera.m_chipSizeYPixel \ binning)
+            Dim photo As Size = photoSize(camera)
+            TextBox_Photo_Dimensions.Text = photo.Width & " x " & photo.Height
         End If
     End Sub
 
@@ -690,9 +698,7 @@ Partial Public Class Form_BrasaRio
     ''' </summary>
     Private Sub ToolStripMenuItem_PhotoDimensions_Show_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_PhotoDimensions_Show.Click
         If cameraSelected Then
-            Dim camera As Class_Camera = geraetschaft.m_Camera(ComboBox_SelectedCameraModel.SelectedIndex + 1)
-            Form_Photo_Dimensions.ClientSize = New Size(camera.m_chipSizeXPixel \ selectedBinning(), _
-                                                        camera.m_chipSizeYPixel \ selectedBinning())
+            Form_Photo_Dimensions.ClientSize = photoSize(geraetschaft.m_Camera(ComboBox_SelectedCameraModel.SelectedIndex + 1))
         End If
         Form_Photo_Dimensions.Show()
     End Sub
