@@ -973,6 +973,7 @@ Partial Class Form_BrasaRio
         Me.FormBorderStyle = FormBorderStyle.FixedSingle
         Me.MainMenuStrip = Me.MenuStrip1
         Me.MaximizeBox = False
+        Me.Text = "BrasaRio"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
