@@ -546,12 +546,12 @@ Partial Public Class Form_BrasaRio
         'min vergr
         geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_minvergr _
             = calcMinMagnification( _
-            CInt(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_focallength), _
+            CInt(calcFocallengthTelescopeWithBarlow()), _
             CInt(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_maxOkBrennweite))
 
         ' Minimum magnification reads m_maxOkBrennweite, which CalcTelescopeResults has just
-        ' stored. It uses the unscaled m_focallength. CInt rounds both inputs to whole numbers,
-        ' with halves going to the even value.
+        ' stored. Both use the Barlow-scaled focal length. CInt rounds both inputs to whole
+        ' numbers, with halves going to the even value.
         ProgressBar_Magnification.Minimum = _
             geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_minvergr
 

@@ -63,6 +63,10 @@ Public Class SelectionTests
             Assert.Equal("10", window.TextBox_SelectedTelescopeFocalRatio.Text)
             Assert.Equal("80", window.TextBox_Magnification.Text)
 
+            window.ComboBox_SelectedTelescopeModel.SelectedIndex = 1
+            Assert.Equal("14", window.Label_MagnificationMin.Text)
+            Assert.Equal(14, window.ProgressBar_Magnification.Minimum)
+
             window.ComboBox_SelectedBarlowModel.SelectedIndex = 1
             Assert.Equal("500", window.TextBox_SelectedTelescopeFocalLength.Text)
             Assert.Equal("20", window.TextBox_Magnification.Text)
