@@ -110,9 +110,9 @@ Partial Public Class Form_BrasaRio
                 ' The text is appended, so the box grows by one block per loaded file.
                 TextBox_EquipmentTypes.Text = TextBox_EquipmentTypes.Text & geraetschaft.String_EquipmentTypes
 
-                ' This stores the file path itself, and the last valid file of the batch is what
+                ' This stores the file's folder, and the last valid file of the batch is what
                 ' remains.
-                regMgr.setSubKey("WORKDIR", loadEquipmentDateien(i))
+                regMgr.setSubKey("WORKDIR", System.IO.Path.GetDirectoryName(loadEquipmentDateien(i)))
 
             Else
                 MsgBox("Please, load an equipment file to proceed", MsgBoxStyle.Information)

@@ -11,7 +11,7 @@ Public Class MainWindowTests
             Assert.Equal(2, window.ProgressBar_LoadedCameras.Value)
             Assert.Equal("2", window.Label_CountEyepieces.Text)
             Assert.Contains("START TELESCOPE", window.TextBox_EquipmentTypes.Text)
-            Assert.Equal(SampleFile, New Class_RegistryManager().getSubKey("WORKDIR"))
+            Assert.Equal(IO.Path.GetDirectoryName(SampleFile), New Class_RegistryManager().getSubKey("WORKDIR"))
         End Using
     End Sub
 
