@@ -130,6 +130,7 @@ Partial Public Class Form_BrasaRio
         newExposureCalculator.DialogForMonochromeCameras = showBoxForMonochromeCameras
         ' The calculator is modal, so the selection cannot change while it is open.
         newExposureCalculator.ShowDialog()
+        newExposureCalculator.Dispose()
     End Sub
 
 #End Region
