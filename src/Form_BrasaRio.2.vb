@@ -157,7 +157,7 @@ Partial Public Class Form_BrasaRio
 
     Private Sub VisitCynelixRoofObservatoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisitCynelixRoofObservatoryToolStripMenuItem.Click
 
-        Form_WebBrowser.Show()
+        showWebPage(Form_WebBrowser.HOMEPAGE)
 
     End Sub
 
@@ -714,27 +714,28 @@ Partial Public Class Form_BrasaRio
 #Region "Manufacturer homepages"
 
     ''' <summary>
-    ''' Each Visit item is enabled only where the chosen entry has an internet address.
+    ''' Opens the web browser window at the address, or turns it there if it is already open. Each
+    ''' manufacturer Visit item is enabled only where the chosen entry has an internet address.
     ''' </summary>
-    Private Sub visitManufacturer(ByVal address As String)
+    Private Sub showWebPage(ByVal address As String)
         Form_WebBrowser.Show()
         Form_WebBrowser.showPage(address)
     End Sub
 
     Private Sub ToolStripMenuItem_TelescopeManufacturer_Visit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_TelescopeManufacturer_Visit.Click
-        visitManufacturer(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_internet)
+        showWebPage(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_internet)
     End Sub
 
     Private Sub ToolStripMenuItem_BarlowManufacturer_Visit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_BarlowManufacturer_Visit.Click
-        visitManufacturer(geraetschaft.m_Barlow(ComboBox_SelectedBarlowModel.SelectedIndex + 1).m_internet)
+        showWebPage(geraetschaft.m_Barlow(ComboBox_SelectedBarlowModel.SelectedIndex + 1).m_internet)
     End Sub
 
     Private Sub ToolStripMenuItem_EyepieceManufacturer_Visit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_EyepieceManufacturer_Visit.Click
-        visitManufacturer(geraetschaft.m_Eyepiece(ComboBox_SelectedEyepieceModel.SelectedIndex + 1).m_internet)
+        showWebPage(geraetschaft.m_Eyepiece(ComboBox_SelectedEyepieceModel.SelectedIndex + 1).m_internet)
     End Sub
 
     Private Sub ToolStripMenuItem_CameraManufacturer_Visit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_CameraManufacturer_Visit.Click
-        visitManufacturer(geraetschaft.m_Camera(ComboBox_SelectedCameraModel.SelectedIndex + 1).m_internet)
+        showWebPage(geraetschaft.m_Camera(ComboBox_SelectedCameraModel.SelectedIndex + 1).m_internet)
     End Sub
 
 #End Region

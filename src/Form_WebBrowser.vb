@@ -7,10 +7,6 @@ Public Class Form_WebBrowser
     ''' </summary>
     Public Const HOMEPAGE As String = "https://example.com/"
 
-    Private Sub Form_WebBrowser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        showPage(HOMEPAGE)
-    End Sub
-
     ''' <summary>
     ''' The title names the address that the page comes from.
     ''' </summary>
