@@ -287,7 +287,7 @@ Partial Public Class Form_BrasaRio
 
 #Region "Eyepiece"
 
-    Private Sub ComboBox_SelectedEyepiece_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_SelectedEyepieceModel.SelectedIndexChanged
+    Private Sub ComboBox_SelectedEyepieceModel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_SelectedEyepieceModel.SelectedIndexChanged
         ' The flag is set before any field is read, so later telescope changes recompute the
         ' eyepiece results.
         eyepieceSelected = True

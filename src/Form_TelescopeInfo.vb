@@ -1,5 +1,5 @@
 Public Class Form_TelescopeInfo
-    Private Sub Form_Registration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form_TelescopeInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Copies the main window's opacity once on load; later changes there are not followed.
         Me.Opacity = Form_BrasaRio.Opacity
     End Sub
