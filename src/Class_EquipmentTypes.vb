@@ -140,10 +140,9 @@ Module ModuleEquipmentTypes
             Dim parser As New Class_LineParser
             Dim startpos As Integer = 1
             Do
-                Dim endpoint As String = Chr(10)
                 ' Lines are split on LF only, so each line of a CRLF file keeps a trailing CR,
                 ' which extractArg strips.
-                pos = InStr(startpos, String_EquipmentTypes, Chr(10))
+                pos = InStr(startpos, String_EquipmentTypes, vbLf)
                 ' The last line may lack a final LF, so it runs to the end of the text.
                 If pos = 0 Then pos = Len(String_EquipmentTypes) + 1
                 ' An empty line (two LFs in a row) is skipped without touching the parser.

@@ -77,8 +77,8 @@ Public Class Class_LineParser
                     Return ""
                 End If
                 ' Removes the CR left over from CRLF line ends.
-                If result <> "" AndAlso Mid(result, Len(result), 1) = Microsoft.VisualBasic.vbCr Then
-                    result = Microsoft.VisualBasic.Left(result, Len(result) - 1)
+                If result <> "" AndAlso Mid(result, Len(result), 1) = vbCr Then
+                    result = Left(result, Len(result) - 1)
                 End If
                 Return result
             End If

@@ -473,7 +473,7 @@ Partial Public Class Form_BrasaRio
 
             ' The result depends on the wavelength control as well as aperture and scaled focal
             ' length.
-            TextBox_Illumination_Telescope.Text = lichtstaerke(CType(NumericUpDown_WaveLength.Value, Single), _
+            TextBox_Illumination_Telescope.Text = lichtstaerke(NumericUpDown_WaveLength.Value, _
                                         geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex +
                                                           1).m_aperture, calcFocallengthTelescopeWithBarlow())
 
@@ -574,8 +574,7 @@ Partial Public Class Form_BrasaRio
         Dim n As Integer = calcStars(geraetschaft.m_Telescope(ComboBox_SelectedTelescopeModel.SelectedIndex + 1).m_limitMagnitude)
         ' When calcStars returns -1, the stars box keeps its previous text.
         If n <> -1 Then
-            Dim s As String = n
-            TextBox_Stars.Text = s
+            TextBox_Stars.Text = n
         End If
 
         ' Calc eyepiece work results
